@@ -55,9 +55,6 @@ Public Class BlogItemTests
         Assert.Equal(New Date(), comment.CommentDATE)
 
         Assert.Empty(post.blogcomments)
-        For Each c As BlogComments In post.blogcomments
-            Assert.Fail("a new post has no comments")
-        Next
 
         Dim replacement As New List(Of BlogComments) From {comment}
         post.blogcomments = replacement
